@@ -8,6 +8,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnEstimate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstimate.Click
         Dim n As Integer
+        CheckColor()
         Calc()
         FT()
         POLevel()
@@ -32,6 +33,15 @@ Partial Public Class Form1
     End Function
 
     Private Sub CheckColor()
+        txtHitAll.BackColor = ColorTmp
+        txtShotAll.BackColor = ColorTmp
+        txtHit3P.BackColor = ColorTmp
+        txt3PAll.BackColor = ColorTmp
+        txtFTHit.BackColor = ColorTmp
+        txtFTAll.BackColor = ColorTmp
+        txtORB.BackColor = ColorTmp
+        txtRBAll.BackColor = ColorTmp
+        txtScore.BackColor = ColorTmp
     End Sub
 
     '数据输出
@@ -40,6 +50,7 @@ Partial Public Class Form1
         ' therefore have to be set before the matching draw line.
         TextBox2.Text = CStr(Loc)        '位置
 
+        RookieA()
         SkillJS = EstimateRND(JSMin, JSMax)            '投篮技术
         txtJS.Text = CStr(SkillJS)
         ' The colour follows the drawn shooting value: 5 and above is red, 3 or 4 is blue, and
@@ -55,12 +66,10 @@ Partial Public Class Form1
         FT()
         txtFT.Text = CStr(EstimateRND(FTMin, FTMax))      '罚球
 
-        RookieA()
         txtSta.Text = CStr(EstimateRND(StaMin, StaMax))      '体力
         txtJR.Text = CStr(EstimateRND(JRMin, JRMax))      '跳跃
         txtDR.Text = CStr(EstimateRND(DRMin, DRMax))      '防反
         txtIS.Text = CStr(EstimateRND(ISMin, ISMax))       '内线得分
-        txtJS.Text = CStr(EstimateRND(JSMin, JSMax))      '投篮技术
         RookieB()
         txtHD.Text = CStr(EstimateRND(HDMin, HDMax))        '耐力
         txtPD.Text = CStr(EstimateRND(PDMin, PDMax))        '速度
