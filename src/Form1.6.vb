@@ -2,14 +2,14 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Inputs are read and checked once by Calc. Only the ranges and random draws repeat while
-    ''' SalaryCheck returns False. The counter stops the loop after 1001 extra rounds, so the click
-    ''' always returns.
+    ''' Inputs are read and checked once by Calc; a failed check ends the click before any draw.
+    ''' Only the ranges and random draws repeat while SalaryCheck returns False. The counter stops
+    ''' the loop after 1001 extra rounds, so the click always returns.
     ''' </summary>
     Private Sub btnEstimate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstimate.Click
         Dim n As Integer
         CheckColor()
-        Calc()
+        If Not Calc() Then Exit Sub
         FT()
         POLevel()
         IptData()
@@ -86,7 +86,7 @@ Partial Public Class Form1
     End Sub
 
     '数据整理
-    Private Sub Calc()
+    Private Function Calc() As Boolean
         '出场时间
         Time = CInt(Val(txtTime.Text))
         '投篮命中数
@@ -95,13 +95,14 @@ Partial Public Class Form1
         ' counts as zero. CInt then rounds halves to the even integer, so "6.5" gives 6 and "7.5"
         ' gives 8.
         ShotAll = CInt(Val(txtShotAll.Text))
-        ' Each failed check colours the conflicting boxes red and moves focus to one of them.
+        ' Each failed check colours the conflicting boxes red, moves focus to one of them and
+        ' returns False.
         If HitAll > ShotAll Then
             MsgBox("命中数不能多于投篮次数。", MsgBoxStyle.OkOnly, "输入错误")
             txtHitAll.BackColor = Color.Red
             txtShotAll.BackColor = Color.Red
             txtHitAll.Focus()
-            Stop
+            Return False
         End If
 
         '三分命中数
@@ -120,7 +121,7 @@ Partial Public Class Form1
             txtHitAll.BackColor = Color.Red
             txtHit3P.BackColor = Color.Red
             txtHitAll.Focus()
-            Stop
+            Return False
         End If
 
         If Shot3PAll > ShotAll Then
@@ -128,7 +129,7 @@ Partial Public Class Form1
             txt3PAll.BackColor = Color.Red
             txtShotAll.BackColor = Color.Red
             txtShotAll.Focus()
-            Stop
+            Return False
         End If
 
         '罚球
@@ -140,7 +141,7 @@ Partial Public Class Form1
             txtFTHit.BackColor = Color.Red
             txtFTAll.BackColor = Color.Red
             txtFTHit.Focus()
-            Stop
+            Return False
         End If
 
         '篮板
@@ -152,7 +153,7 @@ Partial Public Class Form1
             txtORB.BackColor = Color.Red
             txtRBAll.BackColor = Color.Red
             txtORB.Focus()
-            Stop
+            Return False
         End If
 
         ' Defensive rebounds are the total minus offensive ones, e.g. 9 total with 3 offensive
@@ -172,7 +173,7 @@ Partial Public Class Form1
             MsgBox("总分输入错误。", MsgBoxStyle.OkOnly, "输入错误")
             txtScore.BackColor = Color.Red
             txtScore.Focus()
-            Stop
+            Return False
         End If
         Ass = CInt(Val(txtAss.Text))            '助攻
 
@@ -211,7 +212,8 @@ Partial Public Class Form1
                 Loc = 5
             Case Else
         End Select
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' A higher grade gives a higher SLv, from 4500 for A+ down to 800 for D. An unlisted grade

@@ -61,7 +61,7 @@ Public Class FormTests
     <InlineData("txtFTHit", "6", "罚球命中次数不能多于罚球次数。", "txtFTHit txtFTAll")>
     <InlineData("txtORB", "8", "前场篮板球数量不能多于篮板球总数。", "txtORB txtRBAll")>
     <InlineData("txtScore", "21", "总分输入错误。", "txtScore")>
-    Public Sub InconsistentStatsStayMarkedUntilCorrected(box As String, bad As String, message As String, marked As String)
+    Public Sub InconsistentStatsDrawNothingAndStayMarkedUntilCorrected(box As String, bad As String, message As String, marked As String)
         Using f = ShownForm()
             Dim input = f.Controls.Find(box, True).Single()
             Dim good = input.Text
@@ -69,6 +69,7 @@ Public Class FormTests
             input.Text = bad
             Assert.Contains(message, Click(f))
             Assert.All(markedBoxes, Sub(b) Assert.Equal(Color.Red, b.BackColor))
+            Assert.Equal("", f.txtJS.Text)
             input.Text = good
             Assert.Empty(Click(f))
             Assert.All(markedBoxes, Sub(b) Assert.NotEqual(Color.Red, b.BackColor))
