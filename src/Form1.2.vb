@@ -87,13 +87,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sets the free-throw skill range from the made-to-attempted ratio, with 0.6 and 5 attempts as
     ''' cutoffs. A ratio of exactly 0.6 counts as high, and exactly 5 attempts counts as enough.
+    ''' No attempts count as a low rate, as the shooting rates in Calc count 0.
     ''' </summary>
     Private Sub FT()
         ' Low rate on 5 or more attempts narrows the range to 3 to 5.
         If HitFT / FTAll < 0.6 And FTAll >= 5 Then
             FTMax = 5
             FTMin = 3
-        ElseIf HitFT / FTAll < 0.6 And FTAll < 5 Then
+        ElseIf (FTAll = 0 Or HitFT / FTAll < 0.6) And FTAll < 5 Then
             FTMax = 5
             FTMin = 1
         ElseIf HitFT / FTAll >= 0.6 And FTAll >= 5 Then

@@ -12,6 +12,8 @@ Public Class RuleTests
             Assert.Equal("4-8", Ranges(f, "FT"))
             Run(f, "FT", "HitFT", 2, "FTAll", 3)
             Assert.Equal("3-8", Ranges(f, "FT"))
+            Run(f, "FT", "HitFT", 0, "FTAll", 0)
+            Assert.Equal("1-5", Ranges(f, "FT"))
         End Using
     End Sub
 
