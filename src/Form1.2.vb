@@ -68,6 +68,8 @@ Partial Public Class Form1
         GroupBox12.Text = ""
         GroupBox13.Text = ""
         ColorTmp = ComboBox4.BackColor
+        ' Rnd is seeded from the timer once, here, so all later draws follow one sequence.
+        Randomize()
     End Sub
     ''' <summary>
     ''' Returns a whole number from Min to Max inclusive, also left in SkillRND. Rnd() is at least 0
@@ -78,7 +80,6 @@ Partial Public Class Form1
     Function EstimateRND(ByVal Min As Integer, ByVal Max As Integer)
         '项目：新人生成软件
         '功能：产生技能随机数
-        Randomize()
         ' Int truncates before CInt converts, so the value is never rounded up past Max.
         SkillRND = CInt(Int((Max - Min + 1) * Rnd()) + Min)
         Return SkillRND
