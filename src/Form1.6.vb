@@ -132,6 +132,14 @@ Partial Public Class Form1
             Return False
         End If
 
+        If Hit3P > Shot3PAll Or Hit2P > Shot2PAll Then
+            MsgBox("命中数不能多于投篮次数。", MsgBoxStyle.OkOnly, "输入错误")
+            txtHit3P.BackColor = Color.Red
+            txt3PAll.BackColor = Color.Red
+            txtHit3P.Focus()
+            Return False
+        End If
+
         '罚球
         HitFT = CInt(Val(txtFTHit.Text))
         FTAll = CInt(Val(txtFTAll.Text))
