@@ -4,8 +4,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Fills the five Min/Max rating pairs from Time, the shot counts, the rates and Loc. The four
     ''' outer blocks exclude each other on Time and Shot2PAll, so at most one runs and their order
-    ''' does not matter. No block handles Time below 25 together with Shot2PAll of 7 or more.
-    ''' Nothing is set either when Loc is outside 1 to 5 or when a rate is NaN, because NaN fails
+    ''' does not matter. Shot2PAll of 7 or more goes to the last block at any Time.
+    ''' Nothing is set when Loc is outside 1 to 5 or when a rate is NaN, because NaN fails
     ''' both &lt; and &gt;=. In all these cases every pair keeps the value it held before the call.
     ''' </summary>
     Private Sub RookieA()
@@ -76,8 +76,8 @@ Partial Public Class Form1
                     End If
             End Select
         End If
-        ' A Time of exactly 12 lands in this block. A Time of exactly 25 goes to one of the two
-        ' later blocks, depending on Shot2PAll.
+        ' A Time of exactly 12 lands in this block. A Time of exactly 25 goes to the next block
+        ' when Shot2PAll is below 7.
         If Time >= 12 And Time < 25 And Shot2PAll < 7 Then
             Select Case Loc
                 Case 1, 2, 3
@@ -205,8 +205,8 @@ Partial Public Class Form1
                     End If
             End Select
         End If
-        ' A Shot2PAll of exactly 7 lands here, and only when Time is at least 25.
-        If Time >= 25 And Shot2PAll >= 7 Then
+        ' A Shot2PAll of exactly 7 lands here.
+        If Shot2PAll >= 7 Then
             Select Case Loc
                 Case 1, 2, 3
                     If Shot3PAll < 3 And Rate2P < 0.45 Then

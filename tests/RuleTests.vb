@@ -26,6 +26,9 @@ Public Class RuleTests
             ' Time 25 with 7 two-point attempts belongs to the last band.
             Run(f, "RookieA", "Time", 25, "Shot2PAll", 7, "Shot3PAll", 3, "Rate2P", 0.5)
             Assert.Equal("5-7 5-7 5-7 4-7 2-6", Ranges(f, "IS JS JR DR Sta"))
+            ' So does any shorter Time with 7 or more.
+            Run(f, "RookieA", "Time", 20, "Shot2PAll", 8, "Loc", 4, "Shot3PAll", 2, "Rate3P", 0.5)
+            Assert.Equal("5-7 5-7 5-7 3-7 4-7", Ranges(f, "IS JS JR DR Sta"))
             ' Late, with few two-point attempts, guards split the two-point rate at 0.4.
             Run(f, "RookieA", "Time", 30, "Shot2PAll", 6, "Loc", 2, "Shot3PAll", 2, "Rate2P", 0.42)
             Assert.Equal("3-7 2-6 3-5 2-5 2-5", Ranges(f, "IS JS JR DR Sta"))
