@@ -8,15 +8,14 @@ Partial Public Class Form1
     ''' and ID pairs. Nothing is cleared on entry. Any input that no branch matches leaves all six
     ''' values exactly as the previous call left them. Stamina is read with Val(txtSta.Text), which
     ''' returns 0 for an empty or non-numeric box and reads only a leading number. So "" and "abc"
-    ''' count as under 3, "4 pts" counts as 4, and a fraction such as 2.5 counts as under 3. No
-    ''' top-level branch handles Time below 12 with stamina of 3 or more, so that case changes
-    ''' nothing. Every pair assigned in this method keeps Min &lt;= Max, with both ends between 1
-    ''' and 7; hold to that when editing any row.
+    ''' count as under 3, "4 pts" counts as 4, and a fraction such as 2.5 counts as under 3. Time
+    ''' below 12 has one band for any stamina. Every pair assigned in this method keeps Min &lt;=
+    ''' Max, with both ends between 1 and 7; hold to that when editing any row.
     ''' </summary>
     Private Sub RookieC()
         ' Find the correct Catcher action based on situation
         'Play conservative because the bases are open, situation is in the early innings, and gas is abundant
-        If Time < 12 And Val(txtSta.Text) < 3 Then
+        If Time < 12 Then
             ' Find Other Team dRB Rank if Other Team ORB is less than 2
             If ORB < 2 And dRB < 6 Then
                 ' Early band with ORB below 2 and dRB below 6. Loc 3 gets its own Case only in the
@@ -299,9 +298,8 @@ Partial Public Class Form1
             ' Be a little more agressive because the situation is in the middle innings and gas is beginning to get sorted out.  Also do other checks to determine further action.
         ElseIf Time >= 12 And Time < 25 And Val(txtSta.Text) < 3 Then
             ' Middle band with stamina under 3, where Time 12 lands here and Time 25 does not.
-            ' This band has only three ORB/dRB arms, with none for ORB below 2 with dRB of 6 or
-            ' more. Those inputs match nothing, and all six values keep their previous settings.
-            ' The middle band with stamina of 3 or more and both late bands do have that arm.
+            ' This band has only three ORB/dRB arms: dRB of 6 or more takes the last one for any
+            ' ORB. The middle band with stamina of 3 or more and both late bands split it on ORB.
             If ORB < 2 And dRB < 6 Then
                 Select Case Loc
                 Case 1, 2, 3
@@ -406,7 +404,7 @@ Partial Public Class Form1
                         IDMin = 1
                     End If
                 End Select
-            ElseIf ORB >= 2 And dRB >= 6 Then
+            ElseIf dRB >= 6 Then
                 ' Example: ORB 2, dRB 6, Loc 2, SB 4, Foul 3 gives RB 5 to 7, SB 4 to 7 and ID 2
                 ' to 6.
                 Select Case Loc
@@ -515,8 +513,8 @@ Partial Public Class Form1
                     End If
                 End Select
             ElseIf ORB < 2 And dRB >= 6 Then
-                ' This is the arm the stamina-under-3 middle band lacks. Here the quiet case of SB
-                ' below 2 and Foul below 3 gives SB 2 to 3 and ID 2 to 4 for Loc 1 to 3.
+                ' The stamina-under-3 middle band has no arm of its own for this. Here the quiet case
+                ' of SB below 2 and Foul below 3 gives SB 2 to 3 and ID 2 to 4 for Loc 1 to 3.
                 Select Case Loc
                 Case 1, 2, 3
                     RBMax = 5

@@ -69,6 +69,14 @@ Public Class RuleTests
             f.txtSta.Text = "3"
             Run(f, "RookieC", "Time", 25, "ORB", 0, "dRB", 6, "Loc", 3, "SB", 1, "Foul", 3)
             Assert.Equal("2-7 1-4 2-5", Ranges(f, "RB SB ID"))
+            ' Early games have one band for any stamina.
+            f.txtSta.Text = "4"
+            Run(f, "RookieC", "Time", 10, "ORB", 1, "dRB", 4, "Loc", 2, "SB", 3, "Foul", 1)
+            Assert.Equal("1-5 2-7 5-7", Ranges(f, "RB SB ID"))
+            ' In the tired middle band, 6 or more defensive rebounds count as many whatever ORB.
+            f.txtSta.Text = "1"
+            Run(f, "RookieC", "Time", 15, "ORB", 1, "dRB", 7, "Loc", 2, "SB", 4, "Foul", 3)
+            Assert.Equal("5-7 4-7 2-6", Ranges(f, "RB SB ID"))
         End Using
     End Sub
 
