@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Inputs are read and checked once by Calc; a failed check ends the click before any draw.
     ''' Only the ranges and random draws repeat while SalaryCheck returns False. The counter stops

@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Captions are set here at run time, so any text set in the designer is replaced when the form
     ''' loads.

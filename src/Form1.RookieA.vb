@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Fills the five Min/Max rating pairs from Time, the shot counts, the rates and Loc. The four
     ''' outer blocks exclude each other on Time and Shot2PAll, so at most one runs and their order

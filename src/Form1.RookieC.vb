@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Sets three ranges from Time, the stamina box, ORB, dRB, Loc, SB and Foul: RBMin to RBMax,
     ''' SBMin to SBMax, and IDMin to IDMax. The tests run in a fixed order. First comes the Time
