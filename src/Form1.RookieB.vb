@@ -1,8 +1,5 @@
 Partial Public Class Form1
 
-#Region "Base RTB Decisions"
-
-
     ''' <summary>
     ''' Sets six fields, PDMin/PDMax, HDMin/HDMax and PSMin/PSMax, and returns nothing. The outer
     ''' chain crosses Time (below 12, 12 to under 25, 25 and up) with stamina (below 3, 3 to under
@@ -1001,7 +998,5 @@ Partial Public Class Form1
 
         End If
     End Sub
-
-#End Region
 
 End Class

@@ -11,10 +11,7 @@ Partial Public Class Form1
     ''' Max, with both ends between 1 and 7; hold to that when editing any row.
     ''' </summary>
     Private Sub RookieC()
-        ' Find the correct Catcher action based on situation
-        'Play conservative because the bases are open, situation is in the early innings, and gas is abundant
         If Time < 12 Then
-            ' Find Other Team dRB Rank if Other Team ORB is less than 2
             If ORB < 2 And dRB < 6 Then
                 ' Early band with ORB below 2 and dRB below 6. Loc 3 gets its own Case only in the
                 ' two ORB < 2 arms of this band; everywhere else it shares a Case with Loc 1 and
@@ -104,7 +101,6 @@ Partial Public Class Form1
                         IDMin = 1
                     End If
                 End Select
-                'Play conservative because the bases are open, situation is in the early innings, and gas is abundant
             ElseIf ORB < 2 And dRB >= 6 Then
                 ' Same layout as the arm above, for dRB of 6 or more. Example: Loc 3, SB 1, Foul 4
                 ' gives RB 3 to 7, SB 1 to 3 and ID 2 to 5.
@@ -182,7 +178,6 @@ Partial Public Class Form1
                         IDMin = 3
                     End If
                 End Select
-                'Find other team dRB rank if other team ORB is >= 2 and dRB is < 6
             ElseIf ORB >= 2 And dRB < 6 Then
                 ' From here on, Loc 1, 2 and 3 share one Case in every arm. Example: ORB 2, dRB 5,
                 ' Loc 4, SB 0, Foul 0 gives RB 5 to 7, SB 1 to 5 and ID 2 to 6.
@@ -236,7 +231,6 @@ Partial Public Class Form1
                         IDMin = 1
                     End If
                 End Select
-                'Find other team dRB rank if other team ORB is >= 2 and dRB is >= 6
             ElseIf ORB >= 2 And dRB >= 6 Then
                 Select Case Loc
                 ' Example: ORB 3, dRB 8, Loc 1, SB 2, Foul 0 gives RB 4 to 7, SB 3 to 7 and ID 4
@@ -292,8 +286,7 @@ Partial Public Class Form1
                 End Select
             End If
             'END Time < 12
-            'Time >= 12 and < 25 Calling ...Catcher...
-            ' Be a little more agressive because the situation is in the middle innings and gas is beginning to get sorted out.  Also do other checks to determine further action.
+            'Time >= 12 and < 25
         ElseIf Time >= 12 And Time < 25 And Val(txtSta.Text) < 3 Then
             ' Middle band with stamina under 3, where Time 12 lands here and Time 25 does not.
             ' This band has only three ORB/dRB arms: dRB of 6 or more takes the last one for any
@@ -669,8 +662,7 @@ Partial Public Class Form1
                 End Select
             End If
             'Time >= 12 And < 25
-            'Time >= 25 Calling ...Catcher...
-            ' Conservative because the situation is in the late innings and gas is running low.  Do other checks to determine ID
+            'Time >= 25
         ElseIf Time >= 25 And Val(txtSta.Text) < 3 Then
             ' Late band with stamina under 3. Time 25 and anything above land here or in the next
             ' top-level arm, because the middle bands stop below 25. All four ORB/dRB arms are
