@@ -10,12 +10,12 @@ Partial Public Class Form1
         If Not Calc() Then Exit Sub
         FT()
         POLevel()
-        IptData()
+        OutputData()
 
         While SalaryCheck() = False
             FT()
             POLevel()
-            IptData()
+            OutputData()
             n += 1
             If n > 1000 Then
                 Exit While
@@ -43,7 +43,7 @@ Partial Public Class Form1
     End Sub
 
     '数据输出
-    Private Sub IptData()
+    Private Sub OutputData()
         ' Every rating shown here is a fresh random draw between its Min and Max. The bounds
         ' therefore have to be set before the matching draw line.
         TextBox2.Text = CStr(Loc)        '位置
@@ -204,7 +204,7 @@ Partial Public Class Form1
         End If
 
         ' Positions map to 1 through 5, from PG to C. With no match, Loc keeps its previous value,
-        ' which starts at 0, and IptData shows that value.
+        ' which starts at 0, and OutputData shows that value.
         Select Case cboxLocation.SelectedItem
             Case "PG"
                 Loc = 1

@@ -160,7 +160,7 @@ Partial Public Class Form1
     Dim SkillPS As Integer  ' ポジショニング技能
     Dim SkillIS As Integer  ' インサイドシュート技能
     Dim SkillID As Integer  ' インサイドディフェンス技能
-    Dim SKillRB As Integer  ' リバウンド技能
+    Dim SkillRB As Integer  ' リバウンド技能
     Dim SkillSB As Integer  ' シュートブロック技能
     Dim SkillSta As Integer ' スタミナ
     Dim SkillFT As Integer  ' フリースロー技能
