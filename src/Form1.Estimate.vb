@@ -65,12 +65,12 @@ Partial Public Class Form1
         txtFT.Text = CStr(EstimateRND(FTMin, FTMax))      '罚球
 
         txtSta.Text = CStr(EstimateRND(StaMin, StaMax))      '体力
-        txtJR.Text = CStr(EstimateRND(JRMin, JRMax))      '跳跃
-        txtDR.Text = CStr(EstimateRND(DRMin, DRMax))      '防反
+        txtJR.Text = CStr(EstimateRND(JRMin, JRMax))      '范围
+        txtDR.Text = CStr(EstimateRND(DRMin, DRMax))      '运球
         txtIS.Text = CStr(EstimateRND(ISMin, ISMax))       '内线得分
         RookieB()
-        txtHD.Text = CStr(EstimateRND(HDMin, HDMax))        '耐力
-        txtPD.Text = CStr(EstimateRND(PDMin, PDMax))        '速度
+        txtHD.Text = CStr(EstimateRND(HDMin, HDMax))        '控球
+        txtPD.Text = CStr(EstimateRND(PDMin, PDMax))        '外防
         txtPS.Text = CStr(EstimateRND(PSMin, PSMax))        '传球技术
         RookieC()
         txtID.Text = CStr(EstimateRND(IDMin, IDMax))        '内线防守
@@ -80,7 +80,7 @@ Partial Public Class Form1
         txtExp.Text = CStr(EstimateRND(1, 2))        '经验值
         ' POMin and POMax come from POLevel. If no level case matched, they keep their earlier
         ' values, which are 0 before any match.
-        txtPO.Text = CStr(EstimateRND(POMin, POMax))         '站位
+        txtPO.Text = CStr(EstimateRND(POMin, POMax))         '潜力
     End Sub
 
     '数据整理
@@ -251,7 +251,7 @@ Partial Public Class Form1
         End Select
     End Sub
     ''' <summary>
-    ''' A higher level gives a higher positioning range, from 0 to 2 at level 1 up to 9 to 11 at
+    ''' A higher level gives a higher potential range, from 0 to 2 at level 1 up to 9 to 11 at
     ''' level 5. Any other selection leaves the bounds unchanged.
     ''' </summary>
     Private Sub POLevel()

@@ -153,11 +153,11 @@ Partial Public Class Form1
 
     Dim SLv As Integer  ' 選手レベル
     Dim SkillJS As Integer  ' シュート技能
-    Dim SkillJR As Integer  ' リバウンド技能
-    Dim SkillPD As Integer  ' パス技能
+    Dim SkillJR As Integer  ' シュート範囲
+    Dim SkillPD As Integer  ' 外角ディフェンス技能
     Dim SkillHD As Integer  ' ハンドリング技能
     Dim SkillDR As Integer  ' ドライブ技能
-    Dim SkillPS As Integer  ' ポジショニング技能
+    Dim SkillPS As Integer  ' パス技能
     Dim SkillIS As Integer  ' インサイドシュート技能
     Dim SkillID As Integer  ' インサイドディフェンス技能
     Dim SkillRB As Integer  ' リバウンド技能

@@ -81,7 +81,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub PotentialSetsThePositioningRange()
+    Public Sub PotentialSetsThePotentialRatingRange()
         Using f As New Form1
             For Each level In {"1 0-2", "2 3-4", "3 5-6", "4 7-8", "5 9-11"}
                 f.ComboBox2.SelectedItem = level.Split(" "c)(0)
